@@ -15,7 +15,7 @@ Public Class JobTests
     <Fact>
     Public Sub StartShowsFrm1InsideFrmparent()
         Dim parent As frmparent = ShowParent()
-        Assert.IsType(Of frm1)(parent.MdiChildren.Single())
+        Assert.True(Assert.IsType(Of frm1)(parent.MdiChildren.Single()).Visible)
         parent.Close()
     End Sub
 
