@@ -4,7 +4,7 @@ Public Class frm2
         For x As Integer = 0 To dgvkryt.Rows.Count - 1
             ' Column "no" comes from the bound table, not the designer; with no 1 to 9, rows 4 to
             ' 9 get "True".
-            If dgvkryt.Rows(x).Cells("no").Value > 3 Then
+            If Not IsDBNull(dgvkryt.Rows(x).Cells("no").Value) AndAlso dgvkryt.Rows(x).Cells("no").Value > 3 Then
                 dgvkryt.Rows(x).Cells("result").Value = "True"
             Else
                 dgvkryt.Rows(x).Cells("result").Value = "False"

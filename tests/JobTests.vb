@@ -56,9 +56,11 @@ Public Class JobTests
         Dim f2 As frm2 = OpenFrm2(parent)
         f2.dgvkryt.Rows(0).Cells("no").Value = 7
         f2.dgvkryt.Rows(5).Cells("no").Value = 2
+        f2.dgvkryt.Rows(8).Cells("no").Value = DBNull.Value ' a cleared "no" cell
         f2.Button1.PerformClick()
         Assert.Equal("True", f2.dgvkryt.Rows(0).Cells("result").Value)
         Assert.Equal("False", f2.dgvkryt.Rows(5).Cells("result").Value)
+        Assert.Equal("False", f2.dgvkryt.Rows(8).Cells("result").Value)
         parent.Close()
     End Sub
 End Class
