@@ -13,7 +13,7 @@ Public Class frm2
 
     End Sub
 
-    Private Sub frmNowySzablon_Load(ByVal sender As System.Object, _
+    Private Sub frm2_Load(ByVal sender As System.Object, _
                                     ByVal e As System.EventArgs) _
                                     Handles MyBase.Load
 
