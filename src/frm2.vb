@@ -22,15 +22,15 @@ Public Class frm2
         dsNowe.Tables("company").Columns.Add("no", GetType(System.Int32))
         dsNowe.Tables("company").Columns.Add("name", GetType(System.String))
 
-        Dim morf As DataRow
+        Dim row As DataRow
 
-        For morfy As Integer = 1 To 9
+        For no As Integer = 1 To 9
 
-            morf = dsNowe.Tables("company").NewRow
+            row = dsNowe.Tables("company").NewRow
 
-            morf("no") = morfy
-            morf("name") = "row " & morfy
-            dsNowe.Tables("company").Rows.Add(morf)
+            row("no") = no
+            row("name") = "row " & no
+            dsNowe.Tables("company").Rows.Add(row)
 
         Next
 
